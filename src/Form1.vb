@@ -18,8 +18,9 @@ Public Class Form1
         ' a is a field that the loop increments, so it must be reset to 2 on every click.
         a = 2
         jomleha.Text = ""
-        ' The difference is kept in the hidden label d and read back with Val on each step.
-        d.Text = Val(TextBox2.Text) - Val(TextBox1.Text)
+        ' The difference is kept in the hidden label d, written by Str and read back by Val on each
+        ' step: both use the period, whatever the culture.
+        d.Text = Str(Val(TextBox2.Text) - Val(TextBox1.Text))
         jomleha.Text = TextBox1.Text + "،" + TextBox2.Text
         Dim term As Object = Val(TextBox2.Text)
         ' The loop adds terms 3 through n, since the first two are already shown. Start 3, 7 with
@@ -40,8 +41,9 @@ Public Class Form1
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
-        ' Val turns empty or non-numeric text into 0, so once edited this box is never empty.
-        TextBox1.Text = Val(TextBox1.Text)
+        ' A number being typed (a sign, a point) stays as it is; other text becomes its Val, written
+        ' with the period that Val reads.
+        If Not Regex.IsMatch(TextBox1.Text, "^-?[0-9]*\.?[0-9]*$") Then TextBox1.Text = Val(TextBox1.Text).ToString(CultureInfo.InvariantCulture)
         ' Calculation needs a non-zero second term and a non-zero count.
         If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox2.Text <> "0" And TextBox3.Text <> "" And TextBox3.Text <> "0" Then
             Button1.Enabled = True
@@ -51,8 +53,8 @@ Public Class Form1
     End Sub
 
     Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.TextChanged
-        TextBox2.Text = Val(TextBox2.Text)
-        TextBox1.Text = Val(TextBox1.Text)
+        If Not Regex.IsMatch(TextBox2.Text, "^-?[0-9]*\.?[0-9]*$") Then TextBox2.Text = Val(TextBox2.Text).ToString(CultureInfo.InvariantCulture)
+        TextBox1.Text = Val(TextBox1.Text).ToString(CultureInfo.InvariantCulture)
         If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox2.Text <> "0" And TextBox3.Text <> "" And TextBox3.Text <> "0" Then
             Button1.Enabled = True
         Else
@@ -61,8 +63,8 @@ Public Class Form1
     End Sub
 
     Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox3.TextChanged
-        TextBox3.Text = Val(TextBox3.Text)
-        TextBox1.Text = Val(TextBox1.Text)
+        If Not Regex.IsMatch(TextBox3.Text, "^-?[0-9]*\.?[0-9]*$") Then TextBox3.Text = Val(TextBox3.Text).ToString(CultureInfo.InvariantCulture)
+        TextBox1.Text = Val(TextBox1.Text).ToString(CultureInfo.InvariantCulture)
         If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox2.Text <> "0" And TextBox3.Text <> "" And TextBox3.Text <> "0" Then
             Button1.Enabled = True
         Else
@@ -73,7 +75,7 @@ Public Class Form1
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         ' The ratio is kept in the hidden label q. First terms 2, 6 with count 4 give q = 3 and
         ' add 18, 54.
-        q.Text = Val(a2.Text) / Val(a1.Text)
+        q.Text = Str(Val(a2.Text) / Val(a1.Text))
         a = 2
         jomles.Text = ""
         jomles.Text = a1.Text + "،" + a2.Text
@@ -88,8 +90,9 @@ Public Class Form1
     End Sub
 
     Private Sub TextBox6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles a1.TextChanged
-        a1.Text = Val(a1.Text)
-        If a1.Text <> "" And a2.Text <> "" And a2.Text <> "0" And qq.Text <> "" And qq.Text <> "0" Then
+        If Not Regex.IsMatch(a1.Text, "^-?[0-9]*\.?[0-9]*$") Then a1.Text = Val(a1.Text).ToString(CultureInfo.InvariantCulture)
+        ' The ratio divides by the first term, so it must not be 0.
+        If a1.Text <> "" And Val(a1.Text) <> 0 And a2.Text <> "" And a2.Text <> "0" And qq.Text <> "" And qq.Text <> "0" Then
             Button4.Enabled = True
         Else
             Button4.Enabled = False
@@ -97,8 +100,8 @@ Public Class Form1
     End Sub
 
     Private Sub TextBox5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles a2.TextChanged
-        a2.Text = Val(a2.Text)
-        If a1.Text <> "" And a2.Text <> "" And a2.Text <> "0" And qq.Text <> "" And qq.Text <> "0" Then
+        If Not Regex.IsMatch(a2.Text, "^-?[0-9]*\.?[0-9]*$") Then a2.Text = Val(a2.Text).ToString(CultureInfo.InvariantCulture)
+        If a1.Text <> "" And Val(a1.Text) <> 0 And a2.Text <> "" And a2.Text <> "0" And qq.Text <> "" And qq.Text <> "0" Then
             Button4.Enabled = True
         Else
             Button4.Enabled = False
@@ -106,8 +109,8 @@ Public Class Form1
     End Sub
 
     Private Sub TextBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles qq.TextChanged
-        qq.Text = Val(qq.Text)
-        If a1.Text <> "" And a2.Text <> "" And a2.Text <> "0" And qq.Text <> "" And qq.Text <> "0" Then
+        If Not Regex.IsMatch(qq.Text, "^-?[0-9]*\.?[0-9]*$") Then qq.Text = Val(qq.Text).ToString(CultureInfo.InvariantCulture)
+        If a1.Text <> "" And Val(a1.Text) <> 0 And a2.Text <> "" And a2.Text <> "0" And qq.Text <> "" And qq.Text <> "0" Then
             Button4.Enabled = True
         Else
             Button4.Enabled = False

@@ -7,6 +7,17 @@ Public Class Form1Tests
         Return f
     End Function
 
+    ' Runs work under a culture whose decimal separator is not a period, as on a Persian desktop.
+    Private Sub UnderCommaCulture(work As Action)
+        Dim saved = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            work()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = saved
+        End Try
+    End Sub
+
     <Fact>
     Public Sub StartsWithArithmeticAndTheRadioButtonsSwitchTheGroups()
         Using f = Shown()
@@ -26,6 +37,12 @@ Public Class Form1Tests
         Using f = Shown()
             f.TextBox1.Text = "abc"
             Assert.Equal("0", f.TextBox1.Text)
+            ' Typed key by key, a sign and a point stay.
+            f.TextBox1.Text = ""
+            For Each key In "-1.5"
+                f.TextBox1.Text &= key
+            Next
+            Assert.Equal("-1.5", f.TextBox1.Text)
             f.TextBox2.Text = "7"
             Assert.False(f.Button1.Enabled)
             f.TextBox3.Text = "5"
@@ -42,6 +59,9 @@ Public Class Form1Tests
             Assert.False(f.Button4.Enabled)
             f.qq.Text = "4"
             Assert.True(f.Button4.Enabled)
+            ' The ratio divides by the first term.
+            f.a1.Text = "0"
+            Assert.False(f.Button4.Enabled)
         End Using
     End Sub
 
@@ -58,6 +78,14 @@ Public Class Form1Tests
             f.TextBox3.Text = "2"
             f.Button1.PerformClick()
             Assert.Equal("3،7", f.jomleha.Text)
+            UnderCommaCulture(Sub()
+                                  f.TextBox1.Text = "0.5"
+                                  f.TextBox2.Text = "1"
+                                  f.TextBox3.Text = "3"
+                                  f.Button1.PerformClick()
+                              End Sub)
+            Assert.Equal("0.5", f.TextBox1.Text)
+            Assert.Equal("0.5،1،1,5", f.jomleha.Text)
         End Using
     End Sub
 
@@ -72,6 +100,9 @@ Public Class Form1Tests
             Assert.Equal("2،6،18،54", f.jomles.Text)
             f.Button3.PerformClick()
             Assert.Equal("2،6،18،54", Clipboard.GetText())
+            f.a2.Text = "3"
+            UnderCommaCulture(AddressOf f.Button4.PerformClick)
+            Assert.Equal("2،3،4,5،6,75", f.jomles.Text)
         End Using
     End Sub
 
