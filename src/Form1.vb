@@ -1,5 +1,7 @@
 Public Class Form1
     Dim a As Integer = 2
+    ' A number still being typed: an optional sign, digits and at most one point.
+    Const NumberBeingTyped As String = "^-?[0-9]*\.?[0-9]*$"
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         Beep()
         Beep()
@@ -43,7 +45,7 @@ Public Class Form1
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         ' A number being typed (a sign, a point) stays as it is; other text becomes its Val, written
         ' with the period that Val reads.
-        If Not Regex.IsMatch(TextBox1.Text, "^-?[0-9]*\.?[0-9]*$") Then TextBox1.Text = Val(TextBox1.Text).ToString(CultureInfo.InvariantCulture)
+        If Not Regex.IsMatch(TextBox1.Text, NumberBeingTyped) Then TextBox1.Text = Val(TextBox1.Text).ToString(CultureInfo.InvariantCulture)
         ' Calculation needs a non-zero second term and a non-zero count.
         If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox2.Text <> "0" And TextBox3.Text <> "" And TextBox3.Text <> "0" Then
             Button1.Enabled = True
@@ -53,7 +55,7 @@ Public Class Form1
     End Sub
 
     Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.TextChanged
-        If Not Regex.IsMatch(TextBox2.Text, "^-?[0-9]*\.?[0-9]*$") Then TextBox2.Text = Val(TextBox2.Text).ToString(CultureInfo.InvariantCulture)
+        If Not Regex.IsMatch(TextBox2.Text, NumberBeingTyped) Then TextBox2.Text = Val(TextBox2.Text).ToString(CultureInfo.InvariantCulture)
         TextBox1.Text = Val(TextBox1.Text).ToString(CultureInfo.InvariantCulture)
         If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox2.Text <> "0" And TextBox3.Text <> "" And TextBox3.Text <> "0" Then
             Button1.Enabled = True
@@ -63,7 +65,7 @@ Public Class Form1
     End Sub
 
     Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox3.TextChanged
-        If Not Regex.IsMatch(TextBox3.Text, "^-?[0-9]*\.?[0-9]*$") Then TextBox3.Text = Val(TextBox3.Text).ToString(CultureInfo.InvariantCulture)
+        If Not Regex.IsMatch(TextBox3.Text, NumberBeingTyped) Then TextBox3.Text = Val(TextBox3.Text).ToString(CultureInfo.InvariantCulture)
         TextBox1.Text = Val(TextBox1.Text).ToString(CultureInfo.InvariantCulture)
         If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox2.Text <> "0" And TextBox3.Text <> "" And TextBox3.Text <> "0" Then
             Button1.Enabled = True
@@ -90,7 +92,7 @@ Public Class Form1
     End Sub
 
     Private Sub TextBox6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles a1.TextChanged
-        If Not Regex.IsMatch(a1.Text, "^-?[0-9]*\.?[0-9]*$") Then a1.Text = Val(a1.Text).ToString(CultureInfo.InvariantCulture)
+        If Not Regex.IsMatch(a1.Text, NumberBeingTyped) Then a1.Text = Val(a1.Text).ToString(CultureInfo.InvariantCulture)
         ' The ratio divides by the first term, so it must not be 0.
         If a1.Text <> "" And Val(a1.Text) <> 0 And a2.Text <> "" And a2.Text <> "0" And qq.Text <> "" And qq.Text <> "0" Then
             Button4.Enabled = True
@@ -100,7 +102,7 @@ Public Class Form1
     End Sub
 
     Private Sub TextBox5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles a2.TextChanged
-        If Not Regex.IsMatch(a2.Text, "^-?[0-9]*\.?[0-9]*$") Then a2.Text = Val(a2.Text).ToString(CultureInfo.InvariantCulture)
+        If Not Regex.IsMatch(a2.Text, NumberBeingTyped) Then a2.Text = Val(a2.Text).ToString(CultureInfo.InvariantCulture)
         If a1.Text <> "" And Val(a1.Text) <> 0 And a2.Text <> "" And a2.Text <> "0" And qq.Text <> "" And qq.Text <> "0" Then
             Button4.Enabled = True
         Else
@@ -109,7 +111,7 @@ Public Class Form1
     End Sub
 
     Private Sub TextBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles qq.TextChanged
-        If Not Regex.IsMatch(qq.Text, "^-?[0-9]*\.?[0-9]*$") Then qq.Text = Val(qq.Text).ToString(CultureInfo.InvariantCulture)
+        If Not Regex.IsMatch(qq.Text, NumberBeingTyped) Then qq.Text = Val(qq.Text).ToString(CultureInfo.InvariantCulture)
         If a1.Text <> "" And Val(a1.Text) <> 0 And a2.Text <> "" And a2.Text <> "0" And qq.Text <> "" And qq.Text <> "0" Then
             Button4.Enabled = True
         Else
