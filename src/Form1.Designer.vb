@@ -41,7 +41,7 @@ Partial Class Form1
         Me.هندسی = New System.Windows.Forms.GroupBox()
         Me.Button3 = New System.Windows.Forms.Button()
         Me.jomles = New System.Windows.Forms.Label()
-        Me.qq = New System.Windows.Forms.TextBox()
+        Me.n = New System.Windows.Forms.TextBox()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.Button4 = New System.Windows.Forms.Button()
         Me.Label8 = New System.Windows.Forms.Label()
@@ -217,7 +217,7 @@ Partial Class Form1
         Me.هندسی.Controls.Add(Me.Label4)
         Me.هندسی.Controls.Add(Me.Button3)
         Me.هندسی.Controls.Add(Me.jomles)
-        Me.هندسی.Controls.Add(Me.qq)
+        Me.هندسی.Controls.Add(Me.n)
         Me.هندسی.Controls.Add(Me.Label7)
         Me.هندسی.Controls.Add(Me.Button4)
         Me.هندسی.Controls.Add(Me.Label8)
@@ -254,13 +254,13 @@ Partial Class Form1
         Me.jomles.TabIndex = 10
         Me.jomles.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
-        'qq
+        'n
         '
-        Me.qq.Location = New System.Drawing.Point(17, 63)
-        Me.qq.Name = "qq"
-        Me.qq.Size = New System.Drawing.Size(48, 21)
-        Me.qq.TabIndex = 8
-        Me.qq.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.n.Location = New System.Drawing.Point(17, 63)
+        Me.n.Name = "n"
+        Me.n.Size = New System.Drawing.Size(48, 21)
+        Me.n.TabIndex = 8
+        Me.n.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label7
         '
@@ -430,7 +430,7 @@ Partial Class Form1
     Friend WithEvents هندسی As System.Windows.Forms.GroupBox
     Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents jomles As System.Windows.Forms.Label
-    Friend WithEvents qq As System.Windows.Forms.TextBox
+    Friend WithEvents n As System.Windows.Forms.TextBox
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents Label8 As System.Windows.Forms.Label

@@ -82,7 +82,7 @@ Public Class Form1
         jomles.Text = ""
         jomles.Text = a1.Text + "،" + a2.Text
         Dim term As Object = Val(a2.Text)
-        For i As Double = a To Val(qq.Text) - 1
+        For i As Double = a To Val(n.Text) - 1
             jomles.Text &= "،" & term * Val(q.Text)
             a = a + 1
             term = term * Val(q.Text)
@@ -94,7 +94,7 @@ Public Class Form1
     Private Sub TextBox6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles a1.TextChanged
         If Not Regex.IsMatch(a1.Text, NumberBeingTyped) Then a1.Text = Val(a1.Text).ToString(CultureInfo.InvariantCulture)
         ' The ratio divides by the first term, so it must not be 0.
-        If a1.Text <> "" And Val(a1.Text) <> 0 And a2.Text <> "" And a2.Text <> "0" And qq.Text <> "" And qq.Text <> "0" Then
+        If a1.Text <> "" And Val(a1.Text) <> 0 And a2.Text <> "" And a2.Text <> "0" And n.Text <> "" And n.Text <> "0" Then
             Button4.Enabled = True
         Else
             Button4.Enabled = False
@@ -103,16 +103,16 @@ Public Class Form1
 
     Private Sub TextBox5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles a2.TextChanged
         If Not Regex.IsMatch(a2.Text, NumberBeingTyped) Then a2.Text = Val(a2.Text).ToString(CultureInfo.InvariantCulture)
-        If a1.Text <> "" And Val(a1.Text) <> 0 And a2.Text <> "" And a2.Text <> "0" And qq.Text <> "" And qq.Text <> "0" Then
+        If a1.Text <> "" And Val(a1.Text) <> 0 And a2.Text <> "" And a2.Text <> "0" And n.Text <> "" And n.Text <> "0" Then
             Button4.Enabled = True
         Else
             Button4.Enabled = False
         End If
     End Sub
 
-    Private Sub TextBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles qq.TextChanged
-        If Not Regex.IsMatch(qq.Text, NumberBeingTyped) Then qq.Text = Val(qq.Text).ToString(CultureInfo.InvariantCulture)
-        If a1.Text <> "" And Val(a1.Text) <> 0 And a2.Text <> "" And a2.Text <> "0" And qq.Text <> "" And qq.Text <> "0" Then
+    Private Sub TextBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles n.TextChanged
+        If Not Regex.IsMatch(n.Text, NumberBeingTyped) Then n.Text = Val(n.Text).ToString(CultureInfo.InvariantCulture)
+        If a1.Text <> "" And Val(a1.Text) <> 0 And a2.Text <> "" And a2.Text <> "0" And n.Text <> "" And n.Text <> "0" Then
             Button4.Enabled = True
         Else
             Button4.Enabled = False

@@ -54,10 +54,10 @@ Public Class Form1Tests
             f.RadioButton2.Checked = True
             f.a1.Text = "2"
             f.a2.Text = "6"
-            f.qq.Text = "y"
-            Assert.Equal("0", f.qq.Text)
+            f.n.Text = "y"
+            Assert.Equal("0", f.n.Text)
             Assert.False(f.Button4.Enabled)
-            f.qq.Text = "4"
+            f.n.Text = "4"
             Assert.True(f.Button4.Enabled)
             ' The ratio divides by the first term.
             f.a1.Text = "0"
@@ -95,7 +95,7 @@ Public Class Form1Tests
             f.RadioButton2.Checked = True
             f.a1.Text = "2"
             f.a2.Text = "6"
-            f.qq.Text = "4"
+            f.n.Text = "4"
             f.Button4.PerformClick()
             Assert.Equal("2،6،18،54", f.jomles.Text)
             f.Button3.PerformClick()
