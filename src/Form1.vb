@@ -91,7 +91,7 @@ Public Class Form1
         Button3.Enabled = True
     End Sub
 
-    Private Sub TextBox6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles a1.TextChanged
+    Private Sub a1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles a1.TextChanged
         If Not Regex.IsMatch(a1.Text, NumberBeingTyped) Then a1.Text = Val(a1.Text).ToString(CultureInfo.InvariantCulture)
         ' The ratio divides by the first term, so it must not be 0.
         If a1.Text <> "" And Val(a1.Text) <> 0 And a2.Text <> "" And a2.Text <> "0" And n.Text <> "" And n.Text <> "0" Then
@@ -101,7 +101,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub TextBox5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles a2.TextChanged
+    Private Sub a2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles a2.TextChanged
         If Not Regex.IsMatch(a2.Text, NumberBeingTyped) Then a2.Text = Val(a2.Text).ToString(CultureInfo.InvariantCulture)
         If a1.Text <> "" And Val(a1.Text) <> 0 And a2.Text <> "" And a2.Text <> "0" And n.Text <> "" And n.Text <> "0" Then
             Button4.Enabled = True
@@ -110,7 +110,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub TextBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles n.TextChanged
+    Private Sub n_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles n.TextChanged
         If Not Regex.IsMatch(n.Text, NumberBeingTyped) Then n.Text = Val(n.Text).ToString(CultureInfo.InvariantCulture)
         If a1.Text <> "" And Val(a1.Text) <> 0 And a2.Text <> "" And a2.Text <> "0" And n.Text <> "" And n.Text <> "0" Then
             Button4.Enabled = True
