@@ -24,7 +24,7 @@ Public Class Form1
         ' step: both use the period, whatever the culture.
         d.Text = Str(Val(TextBox2.Text) - Val(TextBox1.Text))
         jomleha.Text = TextBox1.Text + "،" + TextBox2.Text
-        Dim term As Object = Val(TextBox2.Text)
+        Dim term As Double = Val(TextBox2.Text)
         ' The loop adds terms 3 through n, since the first two are already shown. Start 3, 7 with
         ' count 5 gives d = 4 and adds 11, 15, 19. A count of 2 or less adds nothing. The bounds
         ' are fixed on entry, so changing a inside the loop does not move them.
@@ -81,7 +81,7 @@ Public Class Form1
         a = 2
         jomles.Text = ""
         jomles.Text = a1.Text + "،" + a2.Text
-        Dim term As Object = Val(a2.Text)
+        Dim term As Double = Val(a2.Text)
         For i As Double = a To Val(n.Text) - 1
             jomles.Text &= "،" & term * Val(q.Text)
             a = a + 1
