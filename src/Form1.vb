@@ -1,7 +1,12 @@
 Public Class Form1
     Dim a As Integer = 2
-    ' A number still being typed: an optional sign, digits and at most one point.
-    Const NumberBeingTyped As String = "^-?[0-9]*\.?[0-9]*$"
+    ' A number still being typed (an optional sign, digits and at most one point) stays as it is;
+    ' other text becomes its Val, written with the period that Val reads.
+    Private Function NumberText(ByVal text As String) As String
+        If Regex.IsMatch(text, "^-?[0-9]*\.?[0-9]*$") Then Return text
+        Return Val(text).ToString(CultureInfo.InvariantCulture)
+    End Function
+
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         Beep()
         Beep()
@@ -43,9 +48,7 @@ Public Class Form1
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
-        ' A number being typed (a sign, a point) stays as it is; other text becomes its Val, written
-        ' with the period that Val reads.
-        If Not Regex.IsMatch(TextBox1.Text, NumberBeingTyped) Then TextBox1.Text = Val(TextBox1.Text).ToString(CultureInfo.InvariantCulture)
+        TextBox1.Text = NumberText(TextBox1.Text)
         ' Calculation needs a non-zero second term and a non-zero count.
         If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox2.Text <> "0" And TextBox3.Text <> "" And TextBox3.Text <> "0" Then
             Button1.Enabled = True
@@ -55,7 +58,7 @@ Public Class Form1
     End Sub
 
     Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.TextChanged
-        If Not Regex.IsMatch(TextBox2.Text, NumberBeingTyped) Then TextBox2.Text = Val(TextBox2.Text).ToString(CultureInfo.InvariantCulture)
+        TextBox2.Text = NumberText(TextBox2.Text)
         TextBox1.Text = Val(TextBox1.Text).ToString(CultureInfo.InvariantCulture)
         If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox2.Text <> "0" And TextBox3.Text <> "" And TextBox3.Text <> "0" Then
             Button1.Enabled = True
@@ -65,7 +68,7 @@ Public Class Form1
     End Sub
 
     Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox3.TextChanged
-        If Not Regex.IsMatch(TextBox3.Text, NumberBeingTyped) Then TextBox3.Text = Val(TextBox3.Text).ToString(CultureInfo.InvariantCulture)
+        TextBox3.Text = NumberText(TextBox3.Text)
         TextBox1.Text = Val(TextBox1.Text).ToString(CultureInfo.InvariantCulture)
         If TextBox1.Text <> "" And TextBox2.Text <> "" And TextBox2.Text <> "0" And TextBox3.Text <> "" And TextBox3.Text <> "0" Then
             Button1.Enabled = True
@@ -92,7 +95,7 @@ Public Class Form1
     End Sub
 
     Private Sub a1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles a1.TextChanged
-        If Not Regex.IsMatch(a1.Text, NumberBeingTyped) Then a1.Text = Val(a1.Text).ToString(CultureInfo.InvariantCulture)
+        a1.Text = NumberText(a1.Text)
         ' The ratio divides by the first term, so it must not be 0.
         If a1.Text <> "" And Val(a1.Text) <> 0 And a2.Text <> "" And a2.Text <> "0" And n.Text <> "" And n.Text <> "0" Then
             Button4.Enabled = True
@@ -102,7 +105,7 @@ Public Class Form1
     End Sub
 
     Private Sub a2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles a2.TextChanged
-        If Not Regex.IsMatch(a2.Text, NumberBeingTyped) Then a2.Text = Val(a2.Text).ToString(CultureInfo.InvariantCulture)
+        a2.Text = NumberText(a2.Text)
         If a1.Text <> "" And Val(a1.Text) <> 0 And a2.Text <> "" And a2.Text <> "0" And n.Text <> "" And n.Text <> "0" Then
             Button4.Enabled = True
         Else
@@ -111,7 +114,7 @@ Public Class Form1
     End Sub
 
     Private Sub n_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles n.TextChanged
-        If Not Regex.IsMatch(n.Text, NumberBeingTyped) Then n.Text = Val(n.Text).ToString(CultureInfo.InvariantCulture)
+        n.Text = NumberText(n.Text)
         If a1.Text <> "" And Val(a1.Text) <> 0 And a2.Text <> "" And a2.Text <> "0" And n.Text <> "" And n.Text <> "0" Then
             Button4.Enabled = True
         Else
